@@ -1,0 +1,63 @@
+Partial Class frmKoerper
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtZH As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblRgR As System.Windows.Forms.Label
+    Friend WithEvents txtZGR As System.Windows.Forms.TextBox
+    Friend WithEvents cbZKoerper As System.Windows.Forms.ComboBox
+    Friend WithEvents txtZKR As System.Windows.Forms.TextBox
+    Friend WithEvents lblZEgR As System.Windows.Forms.Label
+    Friend WithEvents lblZEkR As System.Windows.Forms.Label
+    Friend WithEvents cbZEinheit As System.Windows.Forms.ComboBox
+    Friend WithEvents btZStart As System.Windows.Forms.Button
+    Friend WithEvents btZC As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblZEAd As System.Windows.Forms.Label
+    Friend WithEvents lblZEAg As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtZAd As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtZAg As System.Windows.Forms.TextBox
+    Friend WithEvents lblZEAo As System.Windows.Forms.Label
+    Friend WithEvents lblZEAm As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtZAo As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtZAm As System.Windows.Forms.TextBox
+    Friend WithEvents lblZEV As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtZV As System.Windows.Forms.TextBox
+    Friend WithEvents lblCR As System.Windows.Forms.Label
+    Friend WithEvents lblPEV As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtPV As System.Windows.Forms.TextBox
+    Friend WithEvents lblPEAo As System.Windows.Forms.Label
+    Friend WithEvents lblPEAm As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtPAO As System.Windows.Forms.TextBox
+    Friend WithEvents txtPAM As System.Windows.Forms.TextBox
+    Friend WithEvents lblPEAd As System.Windows.Forms.Label
+    Friend WithEvents lblPEAg As System.Windows.Forms.Label
+    Friend WithEvents txtPAD As System.Windows.Forms.TextBox
+    Friend WithEvents txtPAG As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btPC As System.Windows.Forms.Button
+    Friend WithEvents btPStart As System.Windows.Forms.Button
+    Friend WithEvents cbPEinheit As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPEKB As System.Windows.Forms.Label
+    Friend WithEvents lblPEGB As System.Windows.Forms.Label
+    Friend WithEvents lblPEKL As System.Windows.Forms.Label
+    Friend WithEvents lblPEGL As System.Windows.Forms.Label
+    Friend WithEvents lblPBKB As System.Windows.Forms.Label
+    Friend WithEvents txtPKB As System.Windows.Forms.TextBox
+    Friend WithEvents lblPBKL As System.Windows.Forms.Label
+    Friend WithEvents txtPKL As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtPGB As System.Windows.Forms.TextBox
+    Friend WithEvents cbPKoerper As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtPGL As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmKoerper
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtPH As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents lblPBAd As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents lblKEV As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtKV As System.Windows.Forms.TextBox
+    Friend WithEvents lblKEAo As System.Windows.Forms.Label
+    Friend WithEvents lblKEAm As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtKAo As System.Windows.Forms.TextBox
+    Friend WithEvents txtKAm As System.Windows.Forms.TextBox
+    Friend WithEvents lblKEAd As System.Windows.Forms.Label
+    Friend WithEvents lblKEAg As System.Windows.Forms.Label
+    Friend WithEvents txtKAd As System.Windows.Forms.TextBox
+    Friend WithEvents txtKAg As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents btKC As System.Windows.Forms.Button
+    Friend WithEvents btKStart As System.Windows.Forms.Button
+    Friend WithEvents cbKEinheit As System.Windows.Forms.ComboBox
+    Friend WithEvents lblKEKR As System.Windows.Forms.Label
+    Friend WithEvents lblKEGR As System.Windows.Forms.Label
+    Friend WithEvents lblKBKR As System.Windows.Forms.Label
+    Friend WithEvents txtKKR As System.Windows.Forms.TextBox
+    Friend WithEvents cbKKoerper As System.Windows.Forms.ComboBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents txtKGR As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txtKH As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents lblKBAd As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents lblUEV As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents txtUV As System.Windows.Forms.TextBox
+    Friend WithEvents lblUEAo As System.Windows.Forms.Label
+    Friend WithEvents lblUEAm As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents txtUAo As System.Windows.Forms.TextBox
+    Friend WithEvents txtUAm As System.Windows.Forms.TextBox
+    Friend WithEvents lblUEAd As System.Windows.Forms.Label
+    Friend WithEvents lblUEAg As System.Windows.Forms.Label
+    Friend WithEvents txtUAd As System.Windows.Forms.TextBox
+    Friend WithEvents txtUAg As System.Windows.Forms.TextBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents btUC As System.Windows.Forms.Button
+    Friend WithEvents btUStart As System.Windows.Forms.Button
+    Friend WithEvents cbUEinheit As System.Windows.Forms.ComboBox
+    Friend WithEvents lblUEKR As System.Windows.Forms.Label
+    Friend WithEvents lblUEGR As System.Windows.Forms.Label
+    Friend WithEvents lblUBKR As System.Windows.Forms.Label
+    Friend WithEvents txtUKR As System.Windows.Forms.TextBox
+    Friend WithEvents cbUKoerper As System.Windows.Forms.ComboBox
+    Friend WithEvents lblUBGR As System.Windows.Forms.Label
+    Friend WithEvents txtUGR As System.Windows.Forms.TextBox
+    Friend WithEvents lblUBH As System.Windows.Forms.Label
+    Friend WithEvents txtUH As System.Windows.Forms.TextBox
+    Friend WithEvents lblUBAg As System.Windows.Forms.Label
+
+End Class
