@@ -24,6 +24,7 @@ Partial Public Class frmKoerper
         txtZAm.Text = ""
         txtZAo.Text = ""
         txtZV.Text = ""
+        txtZIAi.Text = ""
         ' CDbl throws on an empty or non-numeric box, so a half-typed entry jumps to Fehler and
         ' leaves the results blank instead of showing a message.
         On Error GoTo Fehler
@@ -76,6 +77,7 @@ Fehler:
         txtZAm.Text = ""
         txtZAo.Text = ""
         txtZV.Text = ""
+        txtZIAi.Text = ""
     End Sub
     Private Sub cbZEinheit_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cbZEinheit.SelectedIndexChanged
         lblZEgR.Text = cbZEinheit.Text

@@ -129,16 +129,17 @@ Partial Public Class frmKoerper
         Exit Sub
 
 ZC:
-        txtZAg.Text = ""
-        txtZAd.Text = ""
-        txtZAm.Text = ""
-        txtZAo.Text = ""
-        txtZV.Text = ""
+        txtKAg.Text = ""
+        txtKAd.Text = ""
+        txtKAm.Text = ""
+        txtKAo.Text = ""
+        txtKV.Text = ""
+        txtKMLS.Text = ""
     End Sub
     Private Sub cbKEinheit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbKEinheit.SelectedIndexChanged
 
         lblKEGR.Text = cbKEinheit.Text
-        lblZEkR.Text = cbKEinheit.Text
+        lblKEKR.Text = cbKEinheit.Text
         lblKEAo.Text = cbKEinheit.Text + "²"
         lblKEAg.Text = cbKEinheit.Text + "²"
         lblKEAd.Text = cbKEinheit.Text + "²"
