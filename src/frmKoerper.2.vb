@@ -16,6 +16,18 @@ Partial Public Class frmKoerper
         End Select
     End Function
 
+    Private Sub btHelp_Click(sender As System.Object, e As System.EventArgs) Handles btHelp.Click
+        MsgBox("In jedem Teil den Körper und die Einheit aus den Listen wählen." & vbCrLf &
+               "Die gegebenen Größen eintippen; ein Punkt wird zum Komma." & vbCrLf &
+               "Die Ergebnisse folgen jedem Tastendruck; C leert den Teil." & vbCrLf &
+               "Kugel: so viele gegebene Größen ankreuzen, wie die Zeile neben den Kästchen sagt;" & vbCrLf &
+               "die anderen werden berechnet. ""h>R"" wählt die größere der beiden möglichen Höhen.",
+               MsgBoxStyle.OkOnly, "Hilfe")
+    End Sub
+    Private Sub btInfo_Click(sender As System.Object, e As System.EventArgs) Handles btInfo.Click
+        MsgBox(Me.Text & vbCrLf & lblCR.Text, MsgBoxStyle.Information, "Info")
+    End Sub
+
 #Region "Zylinder"
 #Region "Berechnen"
     Private Sub btZStart_Click(sender As System.Object, e As System.EventArgs) Handles btZStart.Click
