@@ -25,6 +25,8 @@ Partial Public Class frmKoerper
         ' Branches match the exact item text. If an item's text changes and no branch matches,
         ' visibility, checkbox states, lblImax and iCBUmax all keep the previous solid's values.
         ' The result boxes above are still cleared.
+        ' A branch ticks its presets before it sets iCBUmax, so the limit is lifted until then.
+        If cbUKoerper.Items.Contains(cbUKoerper.Text) Then iCBUmax = 6
         If cbUKoerper.Text = "Kugel" Then
             lblUBH.Visible = False
             txtUH.Visible = False

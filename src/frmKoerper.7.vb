@@ -544,6 +544,56 @@ L0:
         bolCBUHgR = False
     End Sub
 
+    '*****************************************************************************
+    '
+    '           Gegebene Größen ankreuzen
+    '
+    '*****************************************************************************
+    Private Sub cbUGR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUGR.CheckedChanged
+        GegebeneGroesse(cbUGR, txtUGR, bolCBUGR)
+    End Sub
+
+    Private Sub cbUKR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUKR.CheckedChanged
+        GegebeneGroesse(cbUKR, txtUKR, bolCBUKR)
+    End Sub
+
+    Private Sub cbUH_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUH.CheckedChanged
+        GegebeneGroesse(cbUH, txtUH, bolCBUH)
+    End Sub
+
+    Private Sub cbUAlpha_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUAlpha.CheckedChanged
+        GegebeneGroesse(cbUAlpha, txtUalpha, bolCBUAlpha)
+    End Sub
+
+    Private Sub cbUr1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUr1.CheckedChanged
+        GegebeneGroesse(cbUr1, txtUr1, bolCBUR1)
+    End Sub
+
+    Private Sub cbUr2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUr2.CheckedChanged
+        GegebeneGroesse(cbUr2, txtUr2, bolCBUR2)
+    End Sub
+
+    ''' <summary>
+    ''' iCBU counts the ticked boxes. A tick that would take it past iCBUmax, the count that lblImax
+    ''' shows, is taken back at once; the box's flag keeps that taking back from being counted.
+    ''' Only a ticked value can be typed into its box.
+    ''' </summary>
+    Private Sub GegebeneGroesse(ByVal cb As System.Windows.Forms.CheckBox, ByVal txt As System.Windows.Forms.TextBox, ByRef bolCB As Boolean)
+        If bolCB = True Then Exit Sub
+        If cb.Checked = True Then
+            If iCBU < iCBUmax Then
+                iCBU = iCBU + 1
+            Else
+                bolCB = True
+                cb.Checked = False
+                bolCB = False
+            End If
+        Else
+            iCBU = iCBU - 1
+        End If
+        txt.Enabled = cb.Checked
+    End Sub
+
 #End Region
 
 End Class
