@@ -248,7 +248,7 @@ L0:
         e.KeyChar = ""
     End Sub
 
-    Private Sub txtQV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQV.KeyPress
+    Private Sub txtQV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQV.KeyPress, txtQRDe.KeyPress
         'KEINE EINGABE IN QV's TEXTFELD
         e.KeyChar = ""
     End Sub
@@ -613,7 +613,7 @@ L0:
         e.KeyChar = ""
     End Sub
 
-    Private Sub txtPV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPV.KeyPress
+    Private Sub txtPV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPV.KeyPress, txtPSHHB.KeyPress, txtPSHHL.KeyPress
         'KEINE EINGABE IN PV's TEXTFELD
         e.KeyChar = ""
     End Sub

@@ -250,7 +250,7 @@ ZC:
     Private Sub txtKAo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKAo.KeyPress
         e.KeyChar = Chr(0)
     End Sub
-    Private Sub txtKV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKV.KeyPress
+    Private Sub txtKV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKV.KeyPress, txtKMLS.KeyPress
         e.KeyChar = Chr(0)
     End Sub
     Private Sub txtKH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKH.KeyPress

@@ -328,7 +328,7 @@ L0:
         e.KeyChar = Chr(0)
     End Sub
 
-    Private Sub txtUV_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUV.KeyPress
+    Private Sub txtUV_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUV.KeyPress, txtUAi.KeyPress
         e.KeyChar = Chr(0)
     End Sub
 

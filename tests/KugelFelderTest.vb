@@ -52,6 +52,53 @@ Public Class KugelFelderTest
         Assert.Equal({True, True}, {f.cbUGR.Checked, f.cbUAlpha.Checked})
     End Sub
 
+    Private Function Box(name As String) As Windows.Forms.TextBox
+        Return {f.txtUGR, f.txtUKR, f.txtUH, f.txtUr1, f.txtUr2}(Array.IndexOf({"R", "r", "h", "r1", "r2"}, name))
+    End Function
+
+    Private Function Haken(name As String) As Windows.Forms.CheckBox
+        Return {f.cbUGR, f.cbUKR, f.cbUH, f.cbUr1, f.cbUr2}(Array.IndexOf({"R", "r", "h", "r1", "r2"}, name))
+    End Function
+
+    ''' <summary>Ticks the given fields, types them in this order and reads the field worked out.</summary>
+    Private Sub Gegeben(koerper As String, eingaben As String)
+        f.cbUKoerper.SelectedItem = koerper
+        Dim paare = eingaben.Split(" "c).Select(Function(p) p.Split("="c)).ToList()
+        For Each p In paare
+            Haken(p(0)).Checked = True
+        Next
+        For Each p In paare
+            Box(p(0)).Text = p(1)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("Kugelsektor (Kugelausschnitt)", "r=4 h=2", "R", "5,0000", "104,7198")>
+    <InlineData("Kugelsektor (Kugelausschnitt)", "R=5 r=4", "h", "2,0000", "104,7198")>
+    <InlineData("Kugelabschnitt (Kugelsegment)", "R=5 h=2", "r", "4,0000", "54,4543")>
+    <InlineData("Kugelabschnitt (Kugelsegment)", "r=4 h=2", "R", "5,0000", "54,4543")>
+    <InlineData("Kugelabschnitt (Kugelsegment)", "R=5 r=4", "h", "2,0000", "54,4543")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "r1=4 r2=3 h=1", "R", "5,0000", "39,7935")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r1=4 h=1", "r2", "3,0000", "39,7935")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r2=3 h=1", "r1", "4,0000", "39,7935")>
+    <InlineData("Kugelring", "R=5 h=6", "r", "4,0000", "113,0973")>
+    <InlineData("Kugelring", "r=4 h=6", "R", "5,0000", "113,0973")>
+    <InlineData("Kugelring", "R=5 r=4", "h", "6,0000", "113,0973")>
+    Public Sub GivenFieldsYieldTheOther(koerper As String, eingaben As String, gesucht As String, wert As String, volumen As String)
+        Gegeben(koerper, eingaben)
+        Assert.Equal({wert, volumen}, {Box(gesucht).Text, f.txtUV.Text})
+    End Sub
+
+    <Theory>
+    <InlineData("Kugelsektor (Kugelausschnitt)", "R=5 r=4", "2,0000", "8,0000")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r1=4 r2=3", "1,0000", "7,0000")>
+    Public Sub HgRSwitchesToTheOtherHeight(koerper As String, eingaben As String, h As String, hGroesserR As String)
+        Gegeben(koerper, eingaben)
+        Assert.Equal(h, f.txtUH.Text)
+        f.cbUHgR.Checked = True
+        Assert.Equal(hGroesserR, f.txtUH.Text)
+    End Sub
+
     <Fact>
     Public Sub KugelsektorDerivesRFromRAndH()
         f.cbUKoerper.SelectedItem = "Kugelsektor (Kugelausschnitt)"
