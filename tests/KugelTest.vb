@@ -25,10 +25,13 @@ Public Class KugelTest
 
     <Fact>
     Public Sub KugelComputesFromRAndCEmptiesThePart()
-        f.txtUGR.Text = "3"
+        Dim eingaben = {f.txtUH, f.txtUKR, f.txtUr1, f.txtUr2, f.txtUalpha, f.txtUGR}
+        For Each box In eingaben
+            box.Text = "3"
+        Next
         Assert.Equal({"113,0973", "113,0973"}, {f.txtUAo.Text, f.txtUV.Text})
         f.btUC.PerformClick()
-        Assert.Equal({"", "", ""}, {f.txtUGR.Text, f.txtUAo.Text, f.txtUV.Text})
+        Assert.Equal({"", "", "", "", "", "", "", ""}, eingaben.Select(Function(b) b.Text).Concat({f.txtUAo.Text, f.txtUV.Text}))
     End Sub
 
     <Fact>
