@@ -4,7 +4,6 @@ Imports Xunit
 Public Class KugelFelderTest
     Inherits Fenster
 
-
     <Fact>
     Public Sub KugelsektorTakesBackATickPastTheTwoThatLblImaxShows()
         f.cbUKoerper.SelectedItem = "Kugelsektor (Kugelausschnitt)"
@@ -101,11 +100,7 @@ Public Class KugelFelderTest
 
     <Fact>
     Public Sub KugelsektorDerivesRFromRAndH()
-        f.cbUKoerper.SelectedItem = "Kugelsektor (Kugelausschnitt)"
-        f.cbUGR.Checked = True
-        f.cbUH.Checked = True
-        f.txtUGR.Text = "5"
-        f.txtUH.Text = "2"
+        Gegeben("Kugelsektor (Kugelausschnitt)", "R=5 h=2")
         Assert.Equal({"4,0000", "62,8319", "62,8319", "104,7198"}, {f.txtUKR.Text, f.txtUAd.Text, f.txtUAm.Text, f.txtUV.Text})
     End Sub
 End Class
