@@ -22,6 +22,8 @@ Partial Public Class frmKoerper
             txtUH.Text = "0,"
             txtUH.Select(Len(txtUH.Text), 1)
         End If
+        ' H goes back into its box as typed, so the comma and the caret stay where they are.
+        Dim strH As String = txtUH.Text
 
         ' Case texts must match the combo box item text exactly. Unmatched text changes no field,
         ' but the calculation still starts.
@@ -46,7 +48,7 @@ Partial Public Class frmKoerper
                     Else
                         cbUHgR.Checked = False
                     End If
-                    txtUH.Text = Format(H, "0.0000")
+                    txtUH.Text = strH
                     txtUKR.Text = Format(kr, "0.0000")
                 Else
                     'aus r und H Kugelradius berechnen
@@ -58,10 +60,10 @@ Partial Public Class frmKoerper
                         R = (kr * kr + H * H) / (2 * H)
                         If H > R Then
                             cbUHgR.Checked = True
-                            txtUH.Text = H
+                            txtUH.Text = strH
                         Else
                             cbUHgR.Checked = False
-                            txtUH.Text = H
+                            txtUH.Text = strH
                         End If
                         txtUGR.Text = Format(R, "0.0000")
                     End If
@@ -77,7 +79,7 @@ Partial Public Class frmKoerper
                     Else
                         cbUHgR.Checked = False
                     End If
-                    txtUH.Text = Format(H, "0.0000")
+                    txtUH.Text = strH
                     txtUKR.Text = Format(kr, "0.0000")
                 Else
                     'aus r und H Kugelradius berechnen
@@ -87,10 +89,10 @@ Partial Public Class frmKoerper
                         R = (kr * kr + H * H) / (2 * H)
                         If H > R Then
                             cbUHgR.Checked = True
-                            txtUH.Text = H
+                            txtUH.Text = strH
                         Else
                             cbUHgR.Checked = False
-                            txtUH.Text = H
+                            txtUH.Text = strH
                         End If
                         txtUGR.Text = Format(R, "0.0000")
                     End If
@@ -105,14 +107,14 @@ Partial Public Class frmKoerper
                     H = txtUH.Text
                     ' Kugelradius from both circle radii and H. With d = (r1² - r2² + H²) / (2H),
                     ' R = sqrt(r2² + d²). Example: r1=4, r2=3, H=1 gives d=4 and R=5. H=0 divides
-                    ' by zero.
+                    ' by zero. The circles lie on opposite sides of the centre when |r1² - r2²| < H².
                     R = Math.Sqrt(r2 * r2 + ((r1 * r1 - r2 * r2 + H * H) * (r1 * r1 - r2 * r2 + H * H)) / (4 * H * H))
-                    If H > R Then
+                    If Math.Abs(r1 * r1 - r2 * r2) < H * H Then
                         cbUHgR.Checked = True
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     End If
                     txtUGR.Text = Format(R, "0.0000")
                 End If
@@ -126,15 +128,16 @@ Partial Public Class frmKoerper
                     r2 = txtUr2.Text
                     H = txtUH.Text
                     ' Example: R=5, r2=3, H=1 gives sqrt(9 - 1 + 2·1·4) = 4. If r2 > R, the inner
-                    ' root is NaN.
+                    ' root is NaN. r1 lies on the other side of the centre when H exceeds the
+                    ' distance of r2's circle.
                     r1 = Math.Sqrt(r2 * r2 - H * H + 2 * H * Math.Sqrt(R * R - r2 * r2))
                     txtUr1.Text = Format(r1, "0.0000")
-                    If H > R Then
+                    If H > Math.Sqrt(R * R - r2 * r2) Then
                         cbUHgR.Checked = True
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     End If
                 End If
                 If txtUGR.Text <> "" And txtUr1.Text <> "" And txtUH.Text <> "" And cbUGR.Checked And cbUr1.Checked And cbUH.Checked Then
@@ -143,20 +146,21 @@ Partial Public Class frmKoerper
                     R = txtUGR.Text
                     r1 = txtUr1.Text
                     H = txtUH.Text
-                    ' For H <= R both circles lie on the same side of the centre and r2 is the
-                    ' farther one. Example: R=5, r1=4, H=1 gives sqrt(16 - 1 - 6) = 3.
-                    If H <= R Then
+                    ' Where r1's distance from the centre plus H is at most R, r2 is the farther
+                    ' circle on the same side. Example: R=5, r1=4, H=1 gives sqrt(16 - 1 - 6) = 3.
+                    ' Else r2 lies nearer the centre or on its other side.
+                    If H + Math.Sqrt(R * R - r1 * r1) <= R Then
                         r2 = Math.Sqrt(r1 * r1 - H * H - 2 * H * Math.Sqrt(R * R - r1 * r1))
                     Else
                         r2 = Math.Sqrt(r1 * r1 - H * H + 2 * H * Math.Sqrt(R * R - r1 * r1))
                     End If
 
-                    If H > R Then
+                    If H + Math.Sqrt(R * R - r1 * r1) > R Then
                         cbUHgR.Checked = True
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = H
+                        txtUH.Text = strH
                     End If
                     txtUr2.Text = Format(r2, "0.0000")
                 End If
@@ -357,8 +361,8 @@ L1:
                         r1 = txtUr1.Text
                         R = txtUGR.Text
                         ' The cbUHgR setting chooses the sign, as in txtUH_TextChanged: minus for
-                        ' circles on the same side of the centre.
-                        If cbUHgR.Checked = False Then
+                        ' circles on the same side of the centre, where r2's circle fits there.
+                        If cbUHgR.Checked = False And H + Math.Sqrt(R * R - r1 * r1) <= R Then
                             r2 = Math.Sqrt(r1 * r1 - H * H - 2 * H * Math.Sqrt(R * R - r1 * r1))
                             txtUr2.Text = Format(r2, "0.0000")
                         Else

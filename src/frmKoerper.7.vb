@@ -197,15 +197,17 @@ L1:
                     dblUh = txtUH.Text
                     dblUGR = txtUGR.Text
                     dblUr1 = txtUr1.Text
-                    ' The branch is chosen from h against R, and the checkbox is set to match.
+                    ' The minus form, r2 farther on the same side, is taken where that circle fits
+                    ' (r1's distance plus h at most R), and the checkbox is set to match.
                     ' That raises CheckedChanged, which rewrites a non-empty H from GR, r1 and the
                     ' old r2, so H is written back below.
-                    If dblUh <= dblUGR Then
+                    If dblUh + Math.Sqrt(dblUGR ^ 2 - dblUr1 ^ 2) <= dblUGR Then
                         ' Example: R = 5, r1 = 4, h = 1 gives sqrt(16 - 1 - 6) = 3.
                         dblUr2 = Math.Sqrt(dblUr1 ^ 2 - dblUh ^ 2 - 2 * dblUh * Math.Sqrt(dblUGR ^ 2 - dblUr1 ^ 2))
                         cbUHgR.Checked = False
                     Else
-                        ' Example: R = 5, r1 = 4, h = 7 gives sqrt(16 - 49 + 42) = 3.
+                        ' Example: R = 5, r1 = 4, h = 7 gives sqrt(16 - 49 + 42) = 3; R = 5,
+                        ' r1 = 3, h = 2 gives sqrt(9 - 4 + 16) = 4,5826.
                         dblUr2 = Math.Sqrt(dblUr1 ^ 2 - dblUh ^ 2 + 2 * dblUh * Math.Sqrt(dblUGR ^ 2 - dblUr1 ^ 2))
                         cbUHgR.Checked = True
                     End If
@@ -218,9 +220,9 @@ L1:
                     dblUr1 = txtUr1.Text
                     ' The fraction's root is the distance of the r2 circle from the centre.
                     ' Example: r1 = 4, r2 = 3, h = 1 gives sqrt(9 + 64 / 4) = 5. h = 0 divides by
-                    ' zero.
+                    ' zero. The circles lie on opposite sides of the centre when |r1² - r2²| < h².
                     dblUGR = Math.Sqrt(dblUr2 ^ 2 + ((dblUr1 ^ 2 - dblUr2 ^ 2 + dblUh ^ 2) * (dblUr1 ^ 2 - dblUr2 ^ 2 + dblUh ^ 2)) / (4 * dblUh ^ 2))
-                    If dblUh > dblUGR Then cbUHgR.Checked = True Else cbUHgR.Checked = False
+                    If Math.Abs(dblUr1 ^ 2 - dblUr2 ^ 2) < dblUh ^ 2 Then cbUHgR.Checked = True Else cbUHgR.Checked = False
                     txtUH.Text = dblUh
                     txtUGR.Text = Format(dblUGR, "0.0000")
                 End If
@@ -273,7 +275,7 @@ L0:
                     ' This uses the + form regardless of the checkbox. Example: R = 5, r2 = 3, h =
                     ' 1 gives sqrt(9 - 1 + 8) = 4.
                     dblUr1 = Math.Sqrt(dblUr2 ^ 2 - dblUh ^ 2 + 2 * dblUh * Math.Sqrt(dblUGR ^ 2 - dblUr2 ^ 2))
-                    If dblUh > dblUGR Then cbUHgR.Checked = True Else cbUHgR.Checked = False
+                    If dblUh > Math.Sqrt(dblUGR ^ 2 - dblUr2 ^ 2) Then cbUHgR.Checked = True Else cbUHgR.Checked = False
                     ' CheckedChanged above may have rewritten H, so the entered value is restored.
                     txtUH.Text = dblUh
                     txtUr1.Text = Format(dblUr1, "0.0000")
@@ -297,7 +299,7 @@ L0:
                     ' Same formula as in txtUr1_TextChanged.
                     dblUGR = Math.Sqrt(dblUr2 ^ 2 + ((dblUr1 ^ 2 - dblUr2 ^ 2 + dblUh ^ 2) * (dblUr1 ^ 2 - dblUr2 ^ 2 + dblUh ^ 2)) / (4 * dblUh ^ 2))
                     txtUGR.Text = Format(dblUGR, "0.0000")
-                    If dblUGR > dblUh Then cbUHgR.Checked = False Else cbUHgR.Checked = True
+                    If Math.Abs(dblUr1 ^ 2 - dblUr2 ^ 2) >= dblUh ^ 2 Then cbUHgR.Checked = False Else cbUHgR.Checked = True
                     txtUH.Text = dblUh
                 End If
 
@@ -482,11 +484,12 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' There is no test of its own or other flags, so this runs on every change, including those
-    ''' set by the calculations.
+    ''' Only a change made while H is typed is skipped, as H is then given; every other change,
+    ''' including those set by the other calculations, runs this.
     ''' </summary>
     Private Sub cbUHgR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUHgR.CheckedChanged
         On Error GoTo L0
+        If bolUH = True Then Exit Sub
         bolCBUHgR = True
         Dim dblUr1, dblUr2, dblUh, dblUGR, dblUKR As Double
         Select Case cbUKoerper.Text

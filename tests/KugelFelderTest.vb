@@ -80,6 +80,9 @@ Public Class KugelFelderTest
     <InlineData("Kugelschicht (Kugelscheibe)", "r1=4 r2=3 h=1", "R", "5,0000", "39,7935")>
     <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r1=4 h=1", "r2", "3,0000", "39,7935")>
     <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r2=3 h=1", "r1", "4,0000", "39,7935")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "R=5 r1=3 h=2", "r2", "4,5826", "98,4373")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "R=5 h=2 r1=3", "r2", "4,5826", "98,4373")>
+    <InlineData("Kugelschicht (Kugelscheibe)", "r1=3 h=2 R=5", "r2", "4,5826", "98,4373")>
     <InlineData("Kugelring", "R=5 h=6", "r", "4,0000", "113,0973")>
     <InlineData("Kugelring", "r=4 h=6", "R", "5,0000", "113,0973")>
     <InlineData("Kugelring", "R=5 r=4", "h", "6,0000", "113,0973")>
@@ -96,6 +99,34 @@ Public Class KugelFelderTest
         Assert.Equal(h, f.txtUH.Text)
         f.cbUHgR.Checked = True
         Assert.Equal(hGroesserR, f.txtUH.Text)
+    End Sub
+
+    ''' <summary>A layer whose circles lie on both sides of the centre, h below R: ticking R, r1 and r2
+    ''' instead keeps h the sum of their distances.</summary>
+    <Theory>
+    <InlineData("r1=24 r2=20 h=22")>
+    <InlineData("r2=20 h=22 r1=24")>
+    <InlineData("r1=24 h=22 r2=20")>
+    <InlineData("R=25 r2=20 h=22")>
+    <InlineData("R=25 h=22 r2=20")>
+    Public Sub KugelschichtAcrossTheCentreKeepsItsHeight(eingaben As String)
+        Gegeben("Kugelschicht (Kugelscheibe)", eingaben)
+        f.cbUH.Checked = False
+        f.cbUGR.Checked = True
+        f.cbUr1.Checked = True
+        f.txtUr2.Text = "20,0"
+        Assert.Equal("22,0000", f.txtUH.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("R=5", "6,5")>
+    <InlineData("r=4", "2,5")>
+    Public Sub KugelsektorKeepsHAsTyped(andere As String, h As String)
+        Gegeben("Kugelsektor (Kugelausschnitt)", andere & " h=")
+        For Each zeichen In h
+            f.txtUH.SelectedText = zeichen
+        Next
+        Assert.Equal(h, f.txtUH.Text)
     End Sub
 
     <Fact>
