@@ -486,7 +486,7 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Only the area and volume outputs are cleared here, and the entered dimensions are kept.
+    ''' Only the outputs are cleared here, and the entered dimensions are kept.
     ''' Hiding the top-face inputs for the pyramid does not clear them.
     ''' </summary>
     Private Sub cbPKoerper_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPKoerper.SelectedIndexChanged
@@ -496,6 +496,8 @@ L0:
         Me.txtPAM.Text = ""
         Me.txtPAO.Text = ""
         Me.txtPV.Text = ""
+        Me.txtPSHHB.Text = ""
+        Me.txtPSHHL.Text = ""
 
         ' The top-face inputs and the top-area output are shown only for the frustum. The pyramid
         ' does not read them.
