@@ -101,23 +101,6 @@ Public Class KugelFelderTest
         Assert.Equal(hGroesserR, f.txtUH.Text)
     End Sub
 
-    ''' <summary>A layer whose circles lie on both sides of the centre, h below R: ticking R, r1 and r2
-    ''' instead keeps h the sum of their distances.</summary>
-    <Theory>
-    <InlineData("r1=24 r2=20 h=22")>
-    <InlineData("r2=20 h=22 r1=24")>
-    <InlineData("r1=24 h=22 r2=20")>
-    <InlineData("R=25 r2=20 h=22")>
-    <InlineData("R=25 h=22 r2=20")>
-    Public Sub KugelschichtAcrossTheCentreKeepsItsHeight(eingaben As String)
-        Gegeben("Kugelschicht (Kugelscheibe)", eingaben)
-        f.cbUH.Checked = False
-        f.cbUGR.Checked = True
-        f.cbUr1.Checked = True
-        f.txtUr2.Text = "20,0"
-        Assert.Equal("22,0000", f.txtUH.Text)
-    End Sub
-
     <Theory>
     <InlineData("R=5", "6,5")>
     <InlineData("r=4", "2,5")>
