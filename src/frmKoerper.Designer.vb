@@ -197,7 +197,7 @@ Partial Class frmKoerper
         Me.lblUBKZweieck = New System.Windows.Forms.Label()
         Me.txtUKZweieck = New System.Windows.Forms.TextBox()
         Me.txtUSeitenflaecheAs = New System.Windows.Forms.TextBox()
-        Me.lblUESeitenflächeAs = New System.Windows.Forms.Label()
+        Me.lblUESeitenflaecheAs = New System.Windows.Forms.Label()
         Me.lblUBSeitenflaecheAs = New System.Windows.Forms.Label()
         Me.txtUInnenzylinderAz = New System.Windows.Forms.TextBox()
         Me.lblUEInnenzylinder = New System.Windows.Forms.Label()
@@ -213,8 +213,8 @@ Partial Class frmKoerper
         Me.lblZBIAi = New System.Windows.Forms.Label()
         Me.btHelp = New System.Windows.Forms.Button()
         Me.txtUAi = New System.Windows.Forms.TextBox()
-        Me.lblEUAi = New System.Windows.Forms.Label()
-        Me.lblBUAi = New System.Windows.Forms.Label()
+        Me.lblUEAi = New System.Windows.Forms.Label()
+        Me.lblUBAi = New System.Windows.Forms.Label()
         Me.cbUHgR = New System.Windows.Forms.CheckBox()
         Me.lblZRkR = New System.Windows.Forms.Label()
         Me.cbUr1 = New System.Windows.Forms.CheckBox()
@@ -2028,14 +2028,14 @@ Partial Class frmKoerper
         Me.txtUSeitenflaecheAs.TabIndex = 218
         Me.txtUSeitenflaecheAs.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'lblUESeitenflächeAs
+        'lblUESeitenflaecheAs
         '
-        Me.lblUESeitenflächeAs.AutoSize = True
-        Me.lblUESeitenflächeAs.Location = New System.Drawing.Point(823, 232)
-        Me.lblUESeitenflächeAs.Name = "lblUESeitenflächeAs"
-        Me.lblUESeitenflächeAs.Size = New System.Drawing.Size(24, 13)
-        Me.lblUESeitenflächeAs.TabIndex = 220
-        Me.lblUESeitenflächeAs.Text = "cm²"
+        Me.lblUESeitenflaecheAs.AutoSize = True
+        Me.lblUESeitenflaecheAs.Location = New System.Drawing.Point(823, 232)
+        Me.lblUESeitenflaecheAs.Name = "lblUESeitenflaecheAs"
+        Me.lblUESeitenflaecheAs.Size = New System.Drawing.Size(24, 13)
+        Me.lblUESeitenflaecheAs.TabIndex = 220
+        Me.lblUESeitenflaecheAs.Text = "cm²"
         '
         'lblUBSeitenflaecheAs
         '
@@ -2185,25 +2185,25 @@ Partial Class frmKoerper
         Me.txtUAi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtUAi.Visible = False
         '
-        'lblEUAi
+        'lblUEAi
         '
-        Me.lblEUAi.AutoSize = True
-        Me.lblEUAi.Location = New System.Drawing.Point(823, 232)
-        Me.lblEUAi.Name = "lblEUAi"
-        Me.lblEUAi.Size = New System.Drawing.Size(24, 13)
-        Me.lblEUAi.TabIndex = 236
-        Me.lblEUAi.Text = "cm²"
-        Me.lblEUAi.Visible = False
+        Me.lblUEAi.AutoSize = True
+        Me.lblUEAi.Location = New System.Drawing.Point(823, 232)
+        Me.lblUEAi.Name = "lblUEAi"
+        Me.lblUEAi.Size = New System.Drawing.Size(24, 13)
+        Me.lblUEAi.TabIndex = 236
+        Me.lblUEAi.Text = "cm²"
+        Me.lblUEAi.Visible = False
         '
-        'lblBUAi
+        'lblUBAi
         '
-        Me.lblBUAi.AutoSize = True
-        Me.lblBUAi.Location = New System.Drawing.Point(639, 232)
-        Me.lblBUAi.Name = "lblBUAi"
-        Me.lblBUAi.Size = New System.Drawing.Size(78, 13)
-        Me.lblBUAi.TabIndex = 235
-        Me.lblBUAi.Text = "Innenfläche Ai:"
-        Me.lblBUAi.Visible = False
+        Me.lblUBAi.AutoSize = True
+        Me.lblUBAi.Location = New System.Drawing.Point(639, 232)
+        Me.lblUBAi.Name = "lblUBAi"
+        Me.lblUBAi.Size = New System.Drawing.Size(78, 13)
+        Me.lblUBAi.TabIndex = 235
+        Me.lblUBAi.Text = "Innenfläche Ai:"
+        Me.lblUBAi.Visible = False
         '
         'cbUHgR
         '
@@ -2318,8 +2318,8 @@ Partial Class frmKoerper
         Me.Controls.Add(Me.cbUGR)
         Me.Controls.Add(Me.cbUH)
         Me.Controls.Add(Me.txtUAi)
-        Me.Controls.Add(Me.lblEUAi)
-        Me.Controls.Add(Me.lblBUAi)
+        Me.Controls.Add(Me.lblUEAi)
+        Me.Controls.Add(Me.lblUBAi)
         Me.Controls.Add(Me.btHelp)
         Me.Controls.Add(Me.lblZEIAi)
         Me.Controls.Add(Me.txtZIAi)
@@ -2335,7 +2335,7 @@ Partial Class frmKoerper
         Me.Controls.Add(Me.lblUEInnenzylinder)
         Me.Controls.Add(Me.lblUBInnenzylinder)
         Me.Controls.Add(Me.txtUSeitenflaecheAs)
-        Me.Controls.Add(Me.lblUESeitenflächeAs)
+        Me.Controls.Add(Me.lblUESeitenflaecheAs)
         Me.Controls.Add(Me.lblUBSeitenflaecheAs)
         Me.Controls.Add(Me.lblUEKZweieck)
         Me.Controls.Add(Me.pbToroid)

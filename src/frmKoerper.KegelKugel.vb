@@ -274,7 +274,7 @@ ZC:
             End If
         End If
     End Sub
-    Private Sub txtkGR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKGR.KeyPress
+    Private Sub txtKGR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKGR.KeyPress
 
         Dim KeyChar As String
 
@@ -500,10 +500,10 @@ Err:
         lblUEAm.Text = cbUEinheit.Text + "²"
         lblUEAo.Text = cbUEinheit.Text + "²"
         lblUEV.Text = cbUEinheit.Text + "³"
-        lblUESeitenflächeAs.Text = cbUEinheit.Text + "²"
+        lblUESeitenflaecheAs.Text = cbUEinheit.Text + "²"
         lblUEInnenzylinder.Text = cbUEinheit.Text + "²"
         lblUEKZweieck.Text = cbUEinheit.Text + "²"
-        lblEUAi.Text = cbUEinheit.Text + "²"
+        lblUEAi.Text = cbUEinheit.Text + "²"
         Exit Sub
     End Sub
 

@@ -49,7 +49,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -68,9 +68,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             ' cbUHgR is unchecked in every branch, even where it stays hidden. This keeps a hidden
             ' box from staying checked after the previous solid.
             cbUHgR.Visible = False
@@ -117,7 +117,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -136,9 +136,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             ' Four boxes are offered (cbUHgR, cbUH, cbUGR, cbUKR) and none is checked, so the user
             ' picks 2 of 4.
             cbUHgR.Visible = True
@@ -181,7 +181,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -200,9 +200,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             cbUHgR.Visible = True
             cbUHgR.Checked = False
             cbUH.Visible = True
@@ -241,7 +241,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -261,9 +261,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = True
             txtUr2.Visible = True
             lblUEr2.Visible = True
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             cbUHgR.Visible = True
             cbUHgR.Checked = False
             cbUH.Visible = True
@@ -306,7 +306,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = True
             lblUBSeitenflaecheAs.Visible = True
             txtUSeitenflaecheAs.Visible = True
-            lblUESeitenflächeAs.Visible = True
+            lblUESeitenflaecheAs.Visible = True
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -325,9 +325,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             cbUHgR.Visible = False
             cbUHgR.Checked = False
             cbUH.Visible = False
@@ -370,7 +370,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             ' txtUInnenzylinderAz is shown only for this solid.
             lblUBInnenzylinder.Visible = True
             txtUInnenzylinderAz.Visible = True
@@ -390,9 +390,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             ' Unlike sector and segment, cbUHgR is hidden here. The user picks 2 of cbUH, cbUGR
             ' and cbUKR, none pre-checked.
             cbUHgR.Visible = False
@@ -435,7 +435,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -455,9 +455,9 @@ Partial Public Class frmKoerper
             txtUr2.Visible = False
             lblUEr2.Visible = False
             ' txtUAi and its labels are shown only for the hollow sphere.
-            lblBUAi.Visible = True
+            lblUBAi.Visible = True
             txtUAi.Visible = True
-            lblEUAi.Visible = True
+            lblUEAi.Visible = True
             cbUHgR.Visible = False
             cbUHgR.Checked = False
             cbUH.Visible = False
@@ -498,7 +498,7 @@ Partial Public Class frmKoerper
             lblUEKZweieck.Visible = False
             lblUBSeitenflaecheAs.Visible = False
             txtUSeitenflaecheAs.Visible = False
-            lblUESeitenflächeAs.Visible = False
+            lblUESeitenflaecheAs.Visible = False
             lblUBInnenzylinder.Visible = False
             txtUInnenzylinderAz.Visible = False
             lblUEInnenzylinder.Visible = False
@@ -517,9 +517,9 @@ Partial Public Class frmKoerper
             lblUBr2.Visible = False
             txtUr2.Visible = False
             lblUEr2.Visible = False
-            lblBUAi.Visible = False
+            lblUBAi.Visible = False
             txtUAi.Visible = False
-            lblEUAi.Visible = False
+            lblUEAi.Visible = False
             cbUHgR.Visible = False
             cbUHgR.Checked = False
             cbUH.Visible = False

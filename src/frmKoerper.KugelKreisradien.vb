@@ -346,7 +346,7 @@ L0:
         e.KeyChar = Chr(0)
     End Sub
 
-    Private Sub txtuH_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUH.KeyPress
+    Private Sub txtUH_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUH.KeyPress
         Dim strkey As String
         ' Ctrl+C and Ctrl+V keep their codes and skip the filter below, so pasted text is not
         ' checked here.
@@ -374,7 +374,7 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Same filter as txtuH_KeyPress.
+    ''' Same filter as txtUH_KeyPress.
     ''' </summary>
     Private Sub txtUGR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUGR.KeyPress
         Dim strkey As String

@@ -8,12 +8,8 @@ Partial Public Class frmKoerper
     Friend WithEvents lblUEKZweieck As System.Windows.Forms.Label
     Friend WithEvents lblUBKZweieck As System.Windows.Forms.Label
     Friend WithEvents txtUKZweieck As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' The text box spells this name with ae and the label below it with ä. Code that refers to
-    ''' either control must use its exact spelling.
-    ''' </summary>
     Friend WithEvents txtUSeitenflaecheAs As System.Windows.Forms.TextBox
-    Friend WithEvents lblUESeitenflächeAs As System.Windows.Forms.Label
+    Friend WithEvents lblUESeitenflaecheAs As System.Windows.Forms.Label
     Friend WithEvents lblUBSeitenflaecheAs As System.Windows.Forms.Label
     Friend WithEvents txtUInnenzylinderAz As System.Windows.Forms.TextBox
     Friend WithEvents lblUEInnenzylinder As System.Windows.Forms.Label
@@ -29,8 +25,8 @@ Partial Public Class frmKoerper
     Friend WithEvents lblZBIAi As System.Windows.Forms.Label
     Friend WithEvents btHelp As System.Windows.Forms.Button
     Friend WithEvents txtUAi As System.Windows.Forms.TextBox
-    Friend WithEvents lblEUAi As System.Windows.Forms.Label
-    Friend WithEvents lblBUAi As System.Windows.Forms.Label
+    Friend WithEvents lblUEAi As System.Windows.Forms.Label
+    Friend WithEvents lblUBAi As System.Windows.Forms.Label
     ''' <summary>
     ''' Here the cb prefix names a CheckBox, while cbZKoerper, cbZEinheit and the other Koerper and
     ''' Einheit fields with that prefix are ComboBoxes. Check the declared type before treating a cb

@@ -21,7 +21,7 @@ Public Class EingabeTest
         Zeigt("dm", {f.lblPEGL, f.lblPEGB, f.lblPEKL, f.lblPEKB, f.lblPESHHB, f.lblPESHHL}, {f.lblPEAg, f.lblPEAd, f.lblPEAm, f.lblPEAo}, f.lblPEV)
         Zeigt("m", {f.lblKEGR, f.lblKEKR, f.lblKEMLS}, {f.lblKEAg, f.lblKEAd, f.lblKEAm, f.lblKEAo}, f.lblKEV)
         Zeigt("km", {f.lblUEGR, f.lblUEKR, f.lblUEr1, f.lblUEr2},
-              {f.lblUEAg, f.lblUEAd, f.lblUEAm, f.lblUEAo, f.lblUESeitenflächeAs, f.lblUEKZweieck, f.lblUEInnenzylinder, f.lblEUAi}, f.lblUEV)
+              {f.lblUEAg, f.lblUEAd, f.lblUEAm, f.lblUEAo, f.lblUESeitenflaecheAs, f.lblUEKZweieck, f.lblUEInnenzylinder, f.lblUEAi}, f.lblUEV)
         Zeigt("mm", {f.lblQEb, f.lblQEc, f.lblQERDe}, {f.lblQEAg, f.lblQEAd, f.lblQEAm, f.lblQEAo}, f.lblQEV)
     End Sub
 
