@@ -153,10 +153,10 @@ ZC:
     Private Sub cbKKoerper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbKKoerper.Click
         ' Typing or clicking in the combo box also updates which fields are visible, not only a
         ' list selection.
-        cbKKoerper_SelectedIndexChanged(CType(sender, Object), e)
+        cbKKoerper_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub cbKKoerper_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbKKoerper.TextChanged
-        cbKKoerper_SelectedIndexChanged(CType(sender, Object), e)
+        cbKKoerper_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub cbKKoerper_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbKKoerper.SelectedIndexChanged
 
@@ -205,7 +205,7 @@ ZC:
         End If
         ' Results are recalculated on every edit. A half-typed value makes CDbl fail, so the
         ' result fields stay blank until the input parses.
-        btKStart_Click(CType(sender, Object), e)
+        btKStart_Click(sender, e)
         Exit Sub
     End Sub
 
@@ -218,7 +218,7 @@ ZC:
         End If
         bolKGR = False
 
-        btKStart_Click(CType(sender, Object), e)
+        btKStart_Click(sender, e)
         Exit Sub
     End Sub
 
@@ -231,7 +231,7 @@ ZC:
         End If
         bolKKR = False
 
-        btKStart_Click(CType(sender, Object), e)
+        btKStart_Click(sender, e)
         Exit Sub
 
     End Sub
@@ -508,9 +508,9 @@ Err:
     End Sub
 
     Private Sub cbUKoerper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbUKoerper.Click
-        cbUKoerper_SelectedIndexChanged(CType(sender, Object), e)
+        cbUKoerper_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub cbUKoerper_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbUKoerper.TextChanged
-        cbUKoerper_SelectedIndexChanged(CType(sender, Object), e)
+        cbUKoerper_SelectedIndexChanged(sender, e)
     End Sub
 End Class
