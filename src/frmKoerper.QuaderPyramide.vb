@@ -161,24 +161,23 @@ L0:
         Me.txtQC.Text = ""
 
         If cbQKoerper.Text = "Quader" Then
-            ' An Integer assigned to Visible converts to Boolean, with 1 as True and 0 as False.
-            Me.pbQuader.Visible = 1
-            Me.pbWuerfel.Visible = 0
-            Me.lblQBb.Visible = 1
-            Me.lblQBc.Visible = 1
-            Me.txtQB.Visible = 1
-            Me.txtQC.Visible = 1
-            Me.lblQEb.Visible = 1
-            Me.lblQEc.Visible = 1
+            Me.pbQuader.Visible = True
+            Me.pbWuerfel.Visible = False
+            Me.lblQBb.Visible = True
+            Me.lblQBc.Visible = True
+            Me.txtQB.Visible = True
+            Me.txtQC.Visible = True
+            Me.lblQEb.Visible = True
+            Me.lblQEc.Visible = True
         ElseIf cbQKoerper.Text = "Würfel" Then
-            Me.pbQuader.Visible = 0
-            Me.pbWuerfel.Visible = 1
-            Me.lblQBb.Visible = 0
-            Me.lblQBc.Visible = 0
-            Me.txtQB.Visible = 0
-            Me.txtQC.Visible = 0
-            Me.lblQEb.Visible = 0
-            Me.lblQEc.Visible = 0
+            Me.pbQuader.Visible = False
+            Me.pbWuerfel.Visible = True
+            Me.lblQBb.Visible = False
+            Me.lblQBc.Visible = False
+            Me.txtQB.Visible = False
+            Me.txtQC.Visible = False
+            Me.lblQEb.Visible = False
+            Me.lblQEc.Visible = False
         Else 'sonst, wird momentan nichts gemacht.
         End If
     End Sub
@@ -502,29 +501,29 @@ L0:
         ' The top-face inputs and the top-area output are shown only for the frustum. The pyramid
         ' does not read them.
         If cbPKoerper.Text = "Pyramide" Then
-            Me.lblPBKL.Visible = 0
-            Me.txtPKL.Visible = 0
-            Me.lblPEKL.Visible = 0
-            Me.lblPBKB.Visible = 0
-            Me.txtPKB.Visible = 0
-            Me.lblPEKB.Visible = 0
-            Me.lblPBAd.Visible = 0
-            Me.txtPAD.Visible = 0
-            Me.lblPEAd.Visible = 0
-            Me.pbPyramide.Visible = 1
-            Me.pbPyramidenstumpf.Visible = 0
+            Me.lblPBKL.Visible = False
+            Me.txtPKL.Visible = False
+            Me.lblPEKL.Visible = False
+            Me.lblPBKB.Visible = False
+            Me.txtPKB.Visible = False
+            Me.lblPEKB.Visible = False
+            Me.lblPBAd.Visible = False
+            Me.txtPAD.Visible = False
+            Me.lblPEAd.Visible = False
+            Me.pbPyramide.Visible = True
+            Me.pbPyramidenstumpf.Visible = False
         ElseIf cbPKoerper.Text = "Pyramidenstumpf" Then
-            Me.lblPBKL.Visible = 1
-            Me.txtPKL.Visible = 1
-            Me.lblPEKL.Visible = 1
-            Me.lblPBKB.Visible = 1
-            Me.txtPKB.Visible = 1
-            Me.lblPEKB.Visible = 1
-            Me.lblPBAd.Visible = 1
-            Me.txtPAD.Visible = 1
-            Me.lblPEAd.Visible = 1
-            Me.pbPyramidenstumpf.Visible = 1
-            Me.pbPyramide.Visible = 0
+            Me.lblPBKL.Visible = True
+            Me.txtPKL.Visible = True
+            Me.lblPEKL.Visible = True
+            Me.lblPBKB.Visible = True
+            Me.txtPKB.Visible = True
+            Me.lblPEKB.Visible = True
+            Me.lblPBAd.Visible = True
+            Me.txtPAD.Visible = True
+            Me.lblPEAd.Visible = True
+            Me.pbPyramidenstumpf.Visible = True
+            Me.pbPyramide.Visible = False
         Else 'sonst, wird momentan nichts gemacht
         End If
     End Sub
