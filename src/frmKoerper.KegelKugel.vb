@@ -8,9 +8,6 @@ Partial Public Class frmKoerper
     '* Platz
 
     Private Sub txtPGL_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPGL.KeyPress
-
-        Dim KeyChar As String
-
         ' Ctrl+C (3) and Ctrl+V (22) pass through unchanged so copy and paste still work.
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
@@ -29,17 +26,12 @@ Partial Public Class frmKoerper
             Else
                 ' All other keys are replaced by the result of GedruecktesZeichen. CChar keeps
                 ' only its first character.
-                KeyChar = e.KeyChar
-                KeyChar = GedruecktesZeichen(KeyChar)
-                e.KeyChar = CChar(KeyChar)
+                e.KeyChar = CChar(GedruecktesZeichen(e.KeyChar))
             End If
         End If
     End Sub
 
     Private Sub txtPKL_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPKL.KeyPress
-
-        Dim KeyChar As String
-
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
         Else
@@ -51,9 +43,7 @@ Partial Public Class frmKoerper
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtPKL.Select(Len(txtPKL.Text), 1)
             Else
-                KeyChar = e.KeyChar
-                KeyChar = GedruecktesZeichen(KeyChar)
-                e.KeyChar = CChar(KeyChar)
+                e.KeyChar = CChar(GedruecktesZeichen(e.KeyChar))
             End If
         End If
     End Sub
@@ -254,9 +244,6 @@ ZC:
         e.KeyChar = Chr(0)
     End Sub
     Private Sub txtKH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKH.KeyPress
-
-        Dim KeyChar As String
-
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
         Else
@@ -268,16 +255,11 @@ ZC:
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtKH.Select(Len(txtKH.Text), 1)
             Else
-                KeyChar = e.KeyChar
-                KeyChar = GedruecktesZeichen(KeyChar)
-                e.KeyChar = CChar(KeyChar)
+                e.KeyChar = CChar(GedruecktesZeichen(e.KeyChar))
             End If
         End If
     End Sub
     Private Sub txtKGR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKGR.KeyPress
-
-        Dim KeyChar As String
-
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
         Else
@@ -289,16 +271,11 @@ ZC:
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtKGR.Select(Len(txtKGR.Text), 1)
             Else
-                KeyChar = e.KeyChar
-                KeyChar = GedruecktesZeichen(KeyChar)
-                e.KeyChar = CChar(KeyChar)
+                e.KeyChar = CChar(GedruecktesZeichen(e.KeyChar))
             End If
         End If
     End Sub
     Private Sub txtKKR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKKR.KeyPress
-
-        Dim KeyChar As String
-
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
         Else
@@ -310,9 +287,7 @@ ZC:
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtKKR.Select(Len(txtKKR.Text), 1)
             Else
-                KeyChar = e.KeyChar
-                KeyChar = GedruecktesZeichen(KeyChar)
-                e.KeyChar = CChar(KeyChar)
+                e.KeyChar = CChar(GedruecktesZeichen(e.KeyChar))
             End If
         End If
     End Sub

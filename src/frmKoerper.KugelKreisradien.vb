@@ -45,7 +45,6 @@ Partial Public Class frmKoerper
             txtUKR.Select(Len(txtUKR.Text), 1)
         End If
         'declares variables
-        Dim dblUd As Double
         Dim dblUh As Double
         Dim dblUGR As Double
         Dim dblUKR As Double
@@ -104,7 +103,6 @@ Partial Public Class frmKoerper
                     dblUKR = txtUKR.Text
                     dblUh = txtUH.Text
                     dblUGR = (dblUKR ^ 2 + dblUh ^ 2) / (2 * dblUh)
-                    dblUd = 2 * dblUGR
                     If dblUh > dblUGR Then cbUHgR.Checked = True Else cbUHgR.Checked = False
                     txtUH.Text = dblUh
                     txtUGR.Text = Format(dblUGR, "0.0000")
@@ -347,7 +345,6 @@ L0:
     End Sub
 
     Private Sub txtUH_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUH.KeyPress
-        Dim strkey As String
         ' Ctrl+C and Ctrl+V keep their codes and skip the filter below, so pasted text is not
         ' checked here.
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
@@ -367,9 +364,7 @@ L0:
         Else
             ' Every other key, including a converted comma, is replaced by the result of
             ' GedruecktesZeichen.
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 
@@ -377,7 +372,6 @@ L0:
     ''' Same filter as txtUH_KeyPress.
     ''' </summary>
     Private Sub txtUGR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUGR.KeyPress
-        Dim strkey As String
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
             Exit Sub
@@ -389,14 +383,11 @@ L0:
         If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
             txtUGR.Select(Len(txtUGR.Text), 1)
         Else
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 
     Private Sub txtUKR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUKR.KeyPress
-        Dim strkey As String
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
             Exit Sub
@@ -408,14 +399,11 @@ L0:
         If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
             txtUKR.Select(Len(txtUKR.Text), 1)
         Else
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 
     Private Sub txtUr1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUr1.KeyPress
-        Dim strkey As String
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
             Exit Sub
@@ -427,14 +415,11 @@ L0:
         If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
             txtUr1.Select(Len(txtUr1.Text), 1)
         Else
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 
     Private Sub txtUr2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUr2.KeyPress
-        Dim strkey As String
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
             Exit Sub
@@ -446,14 +431,11 @@ L0:
         If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
             txtUr2.Select(Len(txtUr2.Text), 1)
         Else
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 
     Private Sub txtUalpha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtUalpha.KeyPress
-        Dim strkey As String
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             e.KeyChar = e.KeyChar
             Exit Sub
@@ -465,9 +447,7 @@ L0:
         If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
             txtUalpha.Select(Len(txtUalpha.Text), 1)
         Else
-            strkey = e.KeyChar
-            strkey = GedruecktesZeichen(strkey)
-            e.KeyChar = strkey
+            e.KeyChar = GedruecktesZeichen(e.KeyChar)
         End If
     End Sub
 

@@ -2,7 +2,6 @@ Partial Public Class frmKoerper
     Inherits System.Windows.Forms.Form
 
     Private Sub txtZKR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZKR.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -25,9 +24,7 @@ Partial Public Class frmKoerper
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
@@ -257,7 +254,6 @@ L0:
     ''' unchanged. A period (46) becomes a comma (44), and a second comma is dropped.
     ''' </summary>
     Private Sub txtQA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQA.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -280,17 +276,14 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
                 ' Whatever GedruecktesZeichen returns replaces the typed character, so that
                 ' function decides which keys reach the field.
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
 
     Private Sub txtQB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQB.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -313,15 +306,12 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
 
     Private Sub txtQC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQC.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -344,9 +334,7 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
@@ -620,7 +608,6 @@ L0:
     End Sub
 
     Private Sub txtPH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPH.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -643,15 +630,12 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
 
     Private Sub txtPGB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPGB.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -674,15 +658,12 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
 
     Private Sub txtPKB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPKB.KeyPress
-        Dim Zeichen As String
         'WENN STRG+C ODER STRG+V GEDRÜCKT WIRD,
         If Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 22 Then
             'DANN WIRD DAS GEDRÜCKTE ZEICHEN UNVERÄNDERT ÜBERNOMMEN
@@ -705,9 +686,7 @@ L0:
             Else
                 'SONST WIRD DAS GEDRÜCKTE ZEICHEN AN DIE FUNKTION ÜBERGEBEN
                 'UND DEREN RÜCKGABEWERT INS TEXTFELD EINGEGEBEN
-                Zeichen = e.KeyChar
-                Zeichen = GedruecktesZeichen(Zeichen)
-                e.KeyChar = Zeichen
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub

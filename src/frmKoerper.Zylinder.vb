@@ -210,9 +210,7 @@ Fehler:
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtZH.Select(Len(txtZH.Text), 1)
             Else
-                Dim ZT As String = e.KeyChar
-                ZT = GedruecktesZeichen(ZT)
-                e.KeyChar = ZT
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
@@ -229,9 +227,7 @@ Fehler:
             If Asc(e.KeyChar) = 8 And e.KeyChar <> "" Then
                 txtZGR.Select(Len(txtZGR.Text), 1)
             Else
-                Dim ZT As String = e.KeyChar
-                ZT = GedruecktesZeichen(ZT)
-                e.KeyChar = ZT
+                e.KeyChar = GedruecktesZeichen(e.KeyChar)
             End If
         End If
     End Sub
