@@ -9,7 +9,7 @@ Partial Public Class frmKoerper
     ''' </summary>
     Private Function GedruecktesZeichen(Zeichen As String) As String
         Select Case Zeichen
-            Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "0", ","
+            Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9", ","
                 Return Zeichen
             Case Else
                 Return Nothing
