@@ -227,7 +227,7 @@ L1:
             Case "Kugel"
 
             Case "Kugelsektor (Kugelausschnitt)"
-            Case "Kugelsegment (Kugelabschnitt)"
+            Case "Kugelabschnitt (Kugelsegment)"
             Case "Kugelschicht (Kugelscheibe)"
             Case "Kugelschale (Hohlkugel)"
             Case "Kugelkeil"
