@@ -22,8 +22,6 @@ Partial Public Class frmKoerper
             txtUH.Text = "0,"
             txtUH.Select(Len(txtUH.Text), 1)
         End If
-        ' H goes back into its box as typed, so the comma and the caret stay where they are.
-        Dim strH As String = txtUH.Text
 
         ' Case texts must match the combo box item text exactly. Unmatched text changes no field,
         ' but the calculation still starts.
@@ -48,7 +46,6 @@ Partial Public Class frmKoerper
                     Else
                         cbUHgR.Checked = False
                     End If
-                    txtUH.Text = strH
                     txtUKR.Text = Format(kr, "0.0000")
                 Else
                     'aus r und H Kugelradius berechnen
@@ -60,10 +57,8 @@ Partial Public Class frmKoerper
                         R = (kr * kr + H * H) / (2 * H)
                         If H > R Then
                             cbUHgR.Checked = True
-                            txtUH.Text = strH
                         Else
                             cbUHgR.Checked = False
-                            txtUH.Text = strH
                         End If
                         txtUGR.Text = Format(R, "0.0000")
                     End If
@@ -79,7 +74,6 @@ Partial Public Class frmKoerper
                     Else
                         cbUHgR.Checked = False
                     End If
-                    txtUH.Text = strH
                     txtUKR.Text = Format(kr, "0.0000")
                 Else
                     'aus r und H Kugelradius berechnen
@@ -89,10 +83,8 @@ Partial Public Class frmKoerper
                         R = (kr * kr + H * H) / (2 * H)
                         If H > R Then
                             cbUHgR.Checked = True
-                            txtUH.Text = strH
                         Else
                             cbUHgR.Checked = False
-                            txtUH.Text = strH
                         End If
                         txtUGR.Text = Format(R, "0.0000")
                     End If
@@ -111,10 +103,8 @@ Partial Public Class frmKoerper
                     R = Math.Sqrt(r2 * r2 + ((r1 * r1 - r2 * r2 + H * H) * (r1 * r1 - r2 * r2 + H * H)) / (4 * H * H))
                     If Math.Abs(r1 * r1 - r2 * r2) < H * H Then
                         cbUHgR.Checked = True
-                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = strH
                     End If
                     txtUGR.Text = Format(R, "0.0000")
                 End If
@@ -134,10 +124,8 @@ Partial Public Class frmKoerper
                     txtUr1.Text = Format(r1, "0.0000")
                     If H > Math.Sqrt(R * R - r2 * r2) Then
                         cbUHgR.Checked = True
-                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = strH
                     End If
                 End If
                 If txtUGR.Text <> "" And txtUr1.Text <> "" And txtUH.Text <> "" And cbUGR.Checked And cbUr1.Checked And cbUH.Checked Then
@@ -157,10 +145,8 @@ Partial Public Class frmKoerper
 
                     If H + Math.Sqrt(R * R - r1 * r1) > R Then
                         cbUHgR.Checked = True
-                        txtUH.Text = strH
                     Else
                         cbUHgR.Checked = False
-                        txtUH.Text = strH
                     End If
                     txtUr2.Text = Format(r2, "0.0000")
                 End If
